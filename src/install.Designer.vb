@@ -46,6 +46,7 @@ Partial Class install
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         '
         'TextBox1
         '
