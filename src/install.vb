@@ -10,7 +10,7 @@ Public Class install
             MessageBox.Show("Gra została pomyślnie zainstalowana!", "Instalacja gry", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         ' Maximum keeps its default of 100, so Finish unlocks one tick after the message.
-        If ProgressBar1.Value = 100 Then Button1.Enabled = True
+        If ProgressBar1.Value = ProgressBar1.Maximum Then Button1.Enabled = True
 
     End Sub
 
